@@ -247,4 +247,42 @@ namespace SOUNDVOLUMELib {
         [System.Runtime.InteropServices.DispId(-552), System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         void AboutBox();
     }
+    /// <summary>
+    /// The control's event dispinterface. Its IID is the one that
+    /// _DSoundVolumeEvents_EventProvider.Init looks up as 16 bytes. No code of the project handles
+    /// an event of the control, so it declares no member.
+    /// </summary>
+    [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("1ADA4E0A-955A-496D-A404-ACC85C87C9E4"), System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable), System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+    public interface _DSoundVolumeEvents {
+    }
+    /// <summary>
+    /// The managed side of _DSoundVolumeEvents: its events are wired through
+    /// _DSoundVolumeEvents_EventProvider.
+    /// </summary>
+    [System.Runtime.InteropServices.ComEventInterface(typeof(_DSoundVolumeEvents), typeof(_DSoundVolumeEvents_EventProvider)), System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
+    public interface _DSoundVolumeEvents_Event {
+    }
+    /// <summary>
+    /// The control's coclass interface: _DSoundVolume with its events, created as SoundVolumeClass.
+    /// </summary>
+    [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("0DEDA729-4DE6-48CC-98DC-547454D35A8E"), System.Runtime.InteropServices.CoClass(typeof(SoundVolumeClass))]
+    public interface SoundVolume : _DSoundVolume, _DSoundVolumeEvents_Event {
+    }
+    internal sealed partial class _DSoundVolumeEvents_EventProvider {
+        /// <summary>
+        /// Unadvises every sink helper from the connection point, then releases the connection
+        /// point. Before Init has run there is nothing to release.
+        /// </summary>
+        public void Finalize() {
+            lock (this) {
+                if (m_ConnectionPoint == null) {
+                    return;
+                }
+                foreach (_DSoundVolumeEvents_SinkHelper sink in m_aEventSinkHelpers) {
+                    m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                }
+                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+            }
+        }
+    }
 }
