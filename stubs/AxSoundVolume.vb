@@ -22,10 +22,7 @@ Namespace AxSOUNDVOLUMELib
         Public Sub New()
             ' The control draws nothing at run time.
             Visible = False
-            For Each device As String In m_Speakers
-                m_DeviceLevels(device) = New Single() {1, 1, 1}
-            Next
-            For Each device As String In m_Microphones
+            For Each device As String In System.Linq.Enumerable.Concat(m_Speakers, m_Microphones)
                 m_DeviceLevels(device) = New Single() {1, 1, 1}
             Next
         End Sub
