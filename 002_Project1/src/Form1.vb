@@ -167,23 +167,33 @@ Friend Class Form1
     End Sub
 
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-        ' CInt throws InvalidCastException on empty or non-numeric text. It rounds fractions to
-        ' even, so "12.5" gives 12 and "13.5" gives 14. The number goes to the control as typed.
-        ' The Max and Min labels are for display only.
-        SoundVolume1.RecordCDAudioValue(CInt(txtrecCDaudio.Text))
+        ' CInt rounds fractions to even, so "12.5" gives 12 and "13.5" gives 14. The number goes to
+        ' the control as typed. The Max and Min labels are for display only. Text that CInt cannot
+        ' convert (empty, non-numeric or past Integer's range) leaves the level as it is.
+        Try
+            SoundVolume1.RecordCDAudioValue(CInt(txtrecCDaudio.Text))
+        Catch ex As Exception When TypeOf ex Is InvalidCastException Or TypeOf ex Is OverflowException
+            MsgBox("The recording level must be a number from -2147483648 to 2147483647.", MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
 
     Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
-        ' Same conversion rules as the CD audio value: empty or non-numeric text throws, and
-        ' fractions round to even.
-        SoundVolume1.RecordLineInValue(CInt(txtreclinein.Text))
+        ' Same conversion rules as the CD audio value.
+        Try
+            SoundVolume1.RecordLineInValue(CInt(txtreclinein.Text))
+        Catch ex As Exception When TypeOf ex Is InvalidCastException Or TypeOf ex Is OverflowException
+            MsgBox("The recording level must be a number from -2147483648 to 2147483647.", MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
-        ' Same conversion rules as the CD audio value: empty or non-numeric text throws, and
-        ' fractions round to even.
-        SoundVolume1.RecordMicValue(CInt(txtrecmic.Text))
+        ' Same conversion rules as the CD audio value.
+        Try
+            SoundVolume1.RecordMicValue(CInt(txtrecmic.Text))
+        Catch ex As Exception When TypeOf ex Is InvalidCastException Or TypeOf ex Is OverflowException
+            MsgBox("The recording level must be a number from -2147483648 to 2147483647.", MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
     Private Sub Command4_Click()

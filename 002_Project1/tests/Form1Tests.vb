@@ -150,10 +150,30 @@ Public Class Form1Tests
     Public Sub SetConvertsTheTextAsCIntDoes()
         Using form As New Form1()
             form.Show()
-            For Each typed In {"", "loud"}
-                form.txtrecCDaudio.Text = typed
-                Assert.Equal("", Printed(Sub() Assert.Throws(Of InvalidCastException)(AddressOf form.Command1.PerformClick)))
-            Next
+            ' Text that CInt cannot convert shows a message and sends nothing.
+            Dim boxes = {form.txtrecCDaudio, form.txtreclinein, form.txtrecmic}
+            Dim buttons = {form.Command1, form.Command2, form.Command3}
+            Dim messages As Integer
+            Dim onIdle As EventHandler =
+                Sub(sender, e)
+                    Dim opened = Application.OpenForms(Application.OpenForms.Count - 1)
+                    If opened IsNot form Then
+                        messages += 1
+                        opened.Close()
+                    End If
+                End Sub
+            AddHandler Application.Idle, onIdle
+            Try
+                For i = 0 To 2
+                    For Each typed In {"", "loud", "3000000000"}
+                        boxes(i).Text = typed
+                        Assert.Equal("", Printed(AddressOf buttons(i).PerformClick))
+                    Next
+                Next
+            Finally
+                RemoveHandler Application.Idle, onIdle
+            End Try
+            Assert.Equal(9, messages)
             form.txtrecCDaudio.Text = "12.5"
             Assert.Equal(Line("CD Audio: Recording level = 12"), Printed(AddressOf form.Command1.PerformClick))
             form.txtrecCDaudio.Text = "13.5"
