@@ -29,13 +29,11 @@ namespace SOUNDVOLUMELib {
         /// </summary>
         private void Init() {
             System.Runtime.InteropServices.ComTypes.IConnectionPoint pOut = null;
-            // These 16 bytes are the interface ID of the event source. They are laid out in the
-            // order the Guid(byte[]) constructor expects, so they must not be rewritten as a GUID
-            // string without reordering. If the container exposes no connection point for this ID,
-            // FindConnectionPoint throws a COMException rather than returning null.
-            System.Guid tmp = new System.Guid(new byte[] { 10, 78, 218, 26, 90, 149, 109, 73, 164, 4, 172, 200, 92, 135, 201, 228 });
-            m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out pOut);
-            m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)pOut;
+            // The interface ID of the event source. If the container exposes no connection point
+            // for this ID, FindConnectionPoint throws a COMException rather than returning null.
+            System.Guid eventsIid = typeof(_DSoundVolumeEvents).GUID;
+            m_ConnectionPointContainer.FindConnectionPoint(ref eventsIid, out pOut);
+            m_ConnectionPoint = pOut;
             // The list is created only after the connection point lookup succeeds. If the lookup
             // throws, the list stays null.
             m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -248,9 +246,9 @@ namespace SOUNDVOLUMELib {
         void AboutBox();
     }
     /// <summary>
-    /// The control's event dispinterface. Its IID is the one that
-    /// _DSoundVolumeEvents_EventProvider.Init looks up as 16 bytes. No code of the project handles
-    /// an event of the control, so it declares no member.
+    /// The control's event dispinterface, whose connection point
+    /// _DSoundVolumeEvents_EventProvider.Init looks up. No code of the project handles an event of
+    /// the control, so it declares no member.
     /// </summary>
     [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("1ADA4E0A-955A-496D-A404-ACC85C87C9E4"), System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable), System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
     public interface _DSoundVolumeEvents {
